@@ -108,5 +108,9 @@ Public Class Form1
     ByVal bPrevious As Long) _
     As Long
 
+    Private Sub 退出系统ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出系统ToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
 End Class
 End Namespace
