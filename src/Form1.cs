@@ -1,3 +1,4 @@
+using System;
 using System.ComponentModel;
 using System.Data.SqlClient;
 using System.Drawing;
@@ -335,36 +336,36 @@ namespace ZenvaRel
         private static extern int SendMessage(int hwnd, int wMsg, int wParam, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lParam);
 
         [DllImport("user32", EntryPoint = "SetWindowPos", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long SetWindowPos(long hwnd, long hWndInsertAfter, long x, long y, long cx, long cy, long wFlags);
+        public static extern int SetWindowPos(IntPtr hwnd, IntPtr hWndInsertAfter, int x, int y, int cx, int cy, int wFlags);
 
         [DllImport("user32", EntryPoint = "GetCursorPos", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long GetCursorPos(Point lpPoint);
+        public static extern int GetCursorPos(ref Point lpPoint);
 
         [DllImport("user32", EntryPoint = "SetCursorPos", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long SetCursorPos(long X, long Y);
+        public static extern int SetCursorPos(int X, int Y);
 
         [DllImport("user32", EntryPoint = "ClientToScreen", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long ClientToScreen(long hwnd, Point lpPoint);
+        public static extern int ClientToScreen(IntPtr hwnd, ref Point lpPoint);
 
-        [DllImport("c:\\windows\\system\\kernel32.dll ", EntryPoint = "GetTickCount", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long GetTickCount();
+        [DllImport("kernel32", EntryPoint = "GetTickCount", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
+        public static extern int GetTickCount();
 
         [DllImport("user32", EntryPoint = "GetLastActivePopup", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long GetLastActivePopup(long hwndOwnder);
+        public static extern IntPtr GetLastActivePopup(IntPtr hwndOwnder);
 
         [DllImport("user32", EntryPoint = "GetActiveWindow", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long GetActiveWindow();
+        public static extern IntPtr GetActiveWindow();
 
         [DllImport("user32", EntryPoint = "GetDlgCtrlID", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long GetDlgCtrlID(long hwnd);
+        public static extern int GetDlgCtrlID(IntPtr hwnd);
 
         [DllImport("user32", EntryPoint = "GetFocus", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long GetFocus();
+        public static extern IntPtr GetFocus();
 
         [DllImport("user32", EntryPoint = "GetNextDlgGroupItem", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long GetNextDlgGroupItem(long hDlg, long hCtl, long bPrevious);
+        public static extern IntPtr GetNextDlgGroupItem(IntPtr hDlg, IntPtr hCtl, int bPrevious);
 
         [DllImport("user32", EntryPoint = "GetNextDlgTabItem", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
-        public static extern long GetNextDlgTabItem(long hDlg, long hCtl, long bPrevious);
+        public static extern IntPtr GetNextDlgTabItem(IntPtr hDlg, IntPtr hCtl, int bPrevious);
     }
 }

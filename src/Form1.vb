@@ -59,54 +59,54 @@ Public Class Form1
     Public Const WM_USER = &H400
     Public Const END_H10 = 16
     Public Declare Function SetWindowPos Lib "user32" _
-    (ByVal hWnd As Long, _
-     ByVal hWndInsertAfter As Long, _
-     ByVal x As Long, _
-     ByVal y As Long, _
-     ByVal cx As Long, _
-     ByVal cy As Long, _
-     ByVal wFlags As Long) _
-    As Long
+    (ByVal hWnd As IntPtr, _
+     ByVal hWndInsertAfter As IntPtr, _
+     ByVal x As Integer, _
+     ByVal y As Integer, _
+     ByVal cx As Integer, _
+     ByVal cy As Integer, _
+     ByVal wFlags As Integer) _
+    As Integer
     '鼠标
     Declare Function GetCursorPos Lib "user32" _
-   (ByVal lpPoint As System.Drawing.Point) _
-   As Long
+   (ByRef lpPoint As System.Drawing.Point) _
+   As Integer
     ''' <summary>
     ''' SetCursorPos takes screen coordinates, so a point inside a window needs ClientToScreen
     ''' first.
     ''' </summary>
     Declare Function SetCursorPos Lib "user32" _
-   (ByVal X As Long, _
-   ByVal Y As Long) _
-   As Long
+   (ByVal X As Integer, _
+   ByVal Y As Integer) _
+   As Integer
     Declare Function ClientToScreen Lib "user32" _
-   (ByVal hWnd As Long, _
-   ByVal lpPoint As System.Drawing.Point) _
-   As Long
+   (ByVal hWnd As IntPtr, _
+   ByRef lpPoint As System.Drawing.Point) _
+   As Integer
     '时间
-    Declare Function GetTickCount Lib "c:\windows\system\kernel32.dll " () As Long
+    Declare Function GetTickCount Lib "kernel32" () As Integer
 
     '对话框
     Declare Function GetLastActivePopup Lib "user32" _
-   (ByVal hwndOwnder As Long) _
-   As Long
-    Declare Function GetActiveWindow Lib "user32" () As Long
+   (ByVal hwndOwnder As IntPtr) _
+   As IntPtr
+    Declare Function GetActiveWindow Lib "user32" () As IntPtr
 
     '控件
     Declare Function GetDlgCtrlID Lib "user32" _
-  (ByVal hWnd As Long) As Long
-    Declare Function GetFocus Lib "user32" () As Long
+  (ByVal hWnd As IntPtr) As Integer
+    Declare Function GetFocus Lib "user32" () As IntPtr
 
     Declare Function GetNextDlgGroupItem Lib "user32" _
-   (ByVal hDlg As Long, _
-   ByVal hCtl As Long, _
-   ByVal bPrevious As Long) _
-   As Long
+   (ByVal hDlg As IntPtr, _
+   ByVal hCtl As IntPtr, _
+   ByVal bPrevious As Integer) _
+   As IntPtr
     Declare Function GetNextDlgTabItem Lib "user32" _
-    (ByVal hDlg As Long, _
-    ByVal hCtl As Long, _
-    ByVal bPrevious As Long) _
-    As Long
+    (ByVal hDlg As IntPtr, _
+    ByVal hCtl As IntPtr, _
+    ByVal bPrevious As Integer) _
+    As IntPtr
 
     Private Sub 退出系统ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出系统ToolStripMenuItem.Click
         Me.Close()
