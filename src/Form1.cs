@@ -280,26 +280,26 @@ namespace ZenvaRel
         public string sqlconn2;
         public string sqlconn3;
         public string sqlconnweb;
-        private string _text1;
-        private string _text2;
-        private string _text3;
-        private string _text4;
-        private string _text5;
-        private string _text6;
-        private string _text7;
-        private bool _flag1;
-        private bool _flag2;
-        private int _count1;
-        private int _count2;
-        private int _count3;
-        private int _count4;
-        private int _count5;
-        private int _count6;
-        private string _text8;
-        private bool _flag3;
-        private int _count7;
-        private int _count8;
-        private int _count9;
+        private string forex_cur1;
+        private string forex_cur2;
+        private string forex_buy;
+        private string forex_sell;
+        private string forex_open;
+        private string forex_high;
+        private string forex_low;
+        private bool checkd;
+        private bool checklpart1;
+        private int qkikind;
+        private int browindex;
+        private int ginx1;
+        private int ginx2;
+        private int ginx3;
+        private int bscrollnum;
+        private string yjlval;
+        private bool sortcontrol;
+        private int rowwidth;
+        private int startrecn;
+        private int startrecn2;
 
         /// <summary>
         /// Standard SetWindowPos flag values. 1 keeps the current size and 4 keeps the current Z
